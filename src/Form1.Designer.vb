@@ -501,7 +501,7 @@ Partial Class Form1
         Button48.Name = "Button48"
         Button48.Size = New Size(198, 37)
         Button48.TabIndex = 48
-        Button48.Text = "分母約数有り加減30問印刷問題"
+        Button48.Text = "分数の乗法30問印刷問題"
         Button48.UseVisualStyleBackColor = True
         ' 
         ' Form1

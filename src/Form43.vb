@@ -1,0 +1,9 @@
+''' <summary>時間制限分母同じ異符号問題: a drill with 180 seconds.</summary>
+Public Class Form43
+    Inherits DrillForm
+
+    Public Sub New()
+        MyBase.New("時間制限分母同じ異符号問題", "分母同じ異符号", 180)
+    End Sub
+
+End Class

@@ -1,0 +1,9 @@
+''' <summary>分母約数無し異符号30問印刷問題: a worksheet of 30 problems.</summary>
+Public Class Form59
+    Inherits WorksheetForm
+
+    Public Sub New()
+        MyBase.New("分母約数無し異符号30問印刷問題", "分母約数無し異符号", 30)
+    End Sub
+
+End Class

@@ -1,0 +1,9 @@
+''' <summary>時間制限分母約数有り異符号問題: a drill with 180 seconds.</summary>
+Public Class Form64
+    Inherits DrillForm
+
+    Public Sub New()
+        MyBase.New("時間制限分母約数有り異符号問題", "分母約数有り異符号", 180)
+    End Sub
+
+End Class
